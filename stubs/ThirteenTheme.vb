@@ -64,7 +64,7 @@ Public Class ThirteenForm
     Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
         MyBase.OnMouseMove(e)
         Dim Owner As Form = FindForm()
-        If Dragging AndAlso Owner IsNot Nothing AndAlso Owner.WindowState = FormWindowState.Normal Then
+        If Dragging AndAlso Owner IsNot Nothing Then
             Owner.Location = New Point(Owner.Left + e.X - DragStart.X, Owner.Top + e.Y - DragStart.Y)
         End If
     End Sub
@@ -84,6 +84,10 @@ Public Class ThirteenControlBox
 
     Private Scheme As ColorSchemes
     Private HoverPart As Integer = -1
+    ' Maximising fills the screen's working area and restoring puts back the bounds kept here;
+    ' Mono does not report a window manager's maximised state back through WindowState.
+    Private Maximised As Boolean
+    Private NormalBounds As Rectangle
 
     Public Property AccentColor As Color = Color.DodgerBlue
 
@@ -118,7 +122,7 @@ Public Class ThirteenControlBox
             Dim X As Integer = PartWidth \ 2
             G.DrawLine(Sign, X - 5, MidY + 4, X + 5, MidY + 4)
             X += PartWidth
-            If FindForm() IsNot Nothing AndAlso FindForm().WindowState = FormWindowState.Maximized Then
+            If Maximised Then
                 G.DrawRectangle(Sign, X - 3, MidY - 5, 8, 8)
                 G.DrawRectangle(Sign, X - 6, MidY - 2, 8, 8)
             Else
@@ -152,11 +156,13 @@ Public Class ThirteenControlBox
             Case 0
                 Owner.WindowState = FormWindowState.Minimized
             Case 1
-                If Owner.WindowState = FormWindowState.Maximized Then
-                    Owner.WindowState = FormWindowState.Normal
+                If Maximised Then
+                    Owner.Bounds = NormalBounds
                 Else
-                    Owner.WindowState = FormWindowState.Maximized
+                    NormalBounds = Owner.Bounds
+                    Owner.Bounds = Screen.FromControl(Owner).WorkingArea
                 End If
+                Maximised = Not Maximised
             Case 2
                 Owner.Close()
         End Select
