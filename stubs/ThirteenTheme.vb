@@ -50,11 +50,6 @@ Public Class ThirteenForm
         End Using
     End Sub
 
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
-    End Sub
-
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         MyBase.OnMouseDown(e)
         Dragging = e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight
@@ -63,8 +58,8 @@ Public Class ThirteenForm
 
     Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
         MyBase.OnMouseMove(e)
-        Dim Owner As Form = FindForm()
-        If Dragging AndAlso Owner IsNot Nothing Then
+        If Dragging Then
+            Dim Owner As Form = FindForm()
             Owner.Location = New Point(Owner.Left + e.X - DragStart.X, Owner.Top + e.Y - DragStart.Y)
         End If
     End Sub
@@ -136,8 +131,9 @@ Public Class ThirteenControlBox
 
     Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
         MyBase.OnMouseMove(e)
-        If PartAt(e.X) <> HoverPart Then
-            HoverPart = PartAt(e.X)
+        Dim Part As Integer = PartAt(e.X)
+        If Part <> HoverPart Then
+            HoverPart = Part
             Invalidate()
         End If
     End Sub
@@ -151,7 +147,7 @@ Public Class ThirteenControlBox
     Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
         MyBase.OnMouseClick(e)
         Dim Owner As Form = FindForm()
-        If Owner Is Nothing OrElse e.Button <> MouseButtons.Left Then Return
+        If e.Button <> MouseButtons.Left Then Return
         Select Case PartAt(e.X)
             Case 0
                 Owner.WindowState = FormWindowState.Minimized
