@@ -292,9 +292,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ThirteenButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenButton1.Click
-        ' SetDataObject without the copy flag keeps the text on the clipboard only while this
-        ' program runs; it is removed when the application exits.
-        Clipboard.SetDataObject(TextBox1.Text)
+        ' The copy flag keeps the text on the clipboard after the application exits.
+        Clipboard.SetDataObject(TextBox1.Text, True)
     End Sub
 
     ''' <summary>
