@@ -1,16 +1,7 @@
 ' Stand-in for the third-party "Thirteen" theme controls that Form1 is built from; the theme
 ' itself is not to be had, so this is a small working replacement written from the form's calls:
-' the dark scheme, an accent colour, a title strip that moves the borderless window, a control
-' box, flat buttons and owner-drawn combo boxes.
-
-Friend Module ThirteenScheme
-    ''' <summary>Dark scheme: the given grey behind white text.</summary>
-    Sub ApplyDark(ByVal Target As Control, ByVal Grey As Integer)
-        Target.BackColor = Color.FromArgb(Grey, Grey, Grey)
-        Target.ForeColor = Color.White
-        Target.Invalidate()
-    End Sub
-End Module
+' a colour-scheme setting (the form sets the dark colours itself), an accent colour, a title strip
+' that moves the borderless window, a control box, flat buttons and owner-drawn combo boxes.
 
 Public Class ThirteenForm
     Inherits ContainerControl
@@ -20,21 +11,12 @@ Public Class ThirteenForm
     End Enum
 
     Private Const TitleHeight As Integer = 32
-    Private Scheme As ColorSchemes
     Private DragStart As Point
     Private Dragging As Boolean
 
     Public Property AccentColor As Color = Color.DodgerBlue
 
     Public Property ColorScheme As ColorSchemes
-        Get
-            Return Scheme
-        End Get
-        Set(ByVal value As ColorSchemes)
-            Scheme = value
-            ApplyDark(Me, 50)
-        End Set
-    End Property
 
     Public Sub New()
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
@@ -77,7 +59,6 @@ Public Class ThirteenControlBox
         Dark
     End Enum
 
-    Private Scheme As ColorSchemes
     Private HoverPart As Integer = -1
     ' Maximising fills the screen's working area and restoring puts back the bounds kept here;
     ' Mono does not report a window manager's maximised state back through WindowState.
@@ -87,14 +68,6 @@ Public Class ThirteenControlBox
     Public Property AccentColor As Color = Color.DodgerBlue
 
     Public Property ColorScheme As ColorSchemes
-        Get
-            Return Scheme
-        End Get
-        Set(ByVal value As ColorSchemes)
-            Scheme = value
-            ApplyDark(Me, 50)
-        End Set
-    End Property
 
     Public Sub New()
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
@@ -174,21 +147,12 @@ Public Class ThirteenButton
         Dark
     End Enum
 
-    Private Scheme As ColorSchemes
     Private Hover As Boolean
     Private Pressed As Boolean
 
     Public Property AccentColor As Color = Color.DodgerBlue
 
     Public Property ColorScheme As ColorSchemes
-        Get
-            Return Scheme
-        End Get
-        Set(ByVal value As ColorSchemes)
-            Scheme = value
-            ApplyDark(Me, 50)
-        End Set
-    End Property
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         Dim Back As Color = BackColor
@@ -237,19 +201,10 @@ Public Class ThirteenComboBox
         Dark
     End Enum
 
-    Private Scheme As ColorSchemes
 
     Public Property AccentColor As Color = Color.DodgerBlue
 
     Public Property ColorScheme As ColorSchemes
-        Get
-            Return Scheme
-        End Get
-        Set(ByVal value As ColorSchemes)
-            Scheme = value
-            ApplyDark(Me, 50)
-        End Set
-    End Property
 
     ''' <summary>Owner draw: each item on the scheme's back colour, the selected one on the accent.</summary>
     Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
@@ -270,15 +225,6 @@ Public Class ThirteenTextBox
         Dark
     End Enum
 
-    Private Scheme As ColorSchemes
 
     Public Property ColorScheme As ColorSchemes
-        Get
-            Return Scheme
-        End Get
-        Set(ByVal value As ColorSchemes)
-            Scheme = value
-            ApplyDark(Me, 35)
-        End Set
-    End Property
 End Class
