@@ -148,7 +148,7 @@ Partial Public Class Form1
     ''' rewritten.
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        Dim Name As String = ""
+        Dim ArchiveName As String
         If ComboBox1.SelectedIndex = 0 Then
             ITEM_00_LIST()
         ElseIf ComboBox1.SelectedIndex = 1 Then
@@ -271,10 +271,10 @@ Partial Public Class Form1
         ' For example, "menu.txd" with entry "logo" gives "menu:logo". Only the exact spellings
         ' ".txd" and ".TXD" are removed, wherever they occur in the name; a mixed-case ".Txd"
         ' stays. A Nothing entry concatenates as empty text, leaving "menu:".
-        Name = CStr(ComboBox1.SelectedItem)
-        Name = Name.Replace(".txd", "")
-        Name = Name.Replace(".TXD", "")
-        TextBox1.Text = (Name & ":") & ListBox1.SelectedItem
+        ArchiveName = CStr(ComboBox1.SelectedItem)
+        ArchiveName = ArchiveName.Replace(".txd", "")
+        ArchiveName = ArchiveName.Replace(".TXD", "")
+        TextBox1.Text = ArchiveName & ":" & ListBox1.SelectedItem
     End Sub
 
     ''' <summary>
