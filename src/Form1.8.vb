@@ -1,8 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Text
-Imports System.Math
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
