@@ -201,7 +201,6 @@ Public Class ThirteenComboBox
         Dark
     End Enum
 
-
     Public Property AccentColor As Color = Color.DodgerBlue
 
     Public Property ColorScheme As ColorSchemes
@@ -224,7 +223,6 @@ Public Class ThirteenTextBox
     Enum ColorSchemes
         Dark
     End Enum
-
 
     Public Property ColorScheme As ColorSchemes
 End Class
